@@ -53,6 +53,98 @@ Public Class Realizados
         cmComando.Dispose()
     End Sub
 
+    Sub CargaMantenimientos()
+        Dim cnConexion As New SqlCeConnection(System.Configuration.ConfigurationManager.ConnectionStrings("cnconexion").ToString)
+        cnConexion.Open()
+        Dim varDataReader As SqlCeDataReader
+        strSQL = "SELECT mantenimientos.codigo, mantenimientos.fecha, mantenimientos.codigoequipo, equipos.denominacion, mantenimientos.codigocomponente, componentes.actuacion, mantenimientos.actuacionrealizada, componentes.frecuencia" & _
+            " FROM mantenimientos LEFT OUTER JOIN componentes ON mantenimientos.codigocomponente = componentes.codigocomponente LEFT OUTER JOIN equipos ON mantenimientos.codigoequipo = equipos.codigoequipo" & _
+            " ORDER BY mantenimientos.fecha"
+        Dim cmComando As New SqlCeCommand(strSQL, cnConexion)
+        varDataReader = cmComando.ExecuteReader
+
+        ' The column order of RealizadosPreventivos: codigo, fecha, codequipo, equipo, codcompo,
+        ' componente, actuacion, siguiente (the frequency).
+        listaMantiene.Items.Clear()
+        listaMantiene.BeginUpdate()
+        While varDataReader.Read
+            elementoLista = listaMantiene.Items.Add(varDataReader("codigo"))
+            elementoLista.SubItems.Add(varDataReader("fecha"))
+            elementoLista.SubItems.Add(varDataReader("codigoequipo"))
+            elementoLista.SubItems.Add(varDataReader("denominacion"))
+            elementoLista.SubItems.Add(varDataReader("codigocomponente"))
+            elementoLista.SubItems.Add(varDataReader("actuacion"))
+            elementoLista.SubItems.Add(varDataReader("actuacionrealizada"))
+            elementoLista.SubItems.Add(varDataReader("frecuencia"))
+        End While
+        varDataReader.Close()
+        listaMantiene.EndUpdate()
+        cnConexion.Close()
+        cnConexion.Dispose()
+        cmComando.Dispose()
+    End Sub
+
+    Private Sub listaMantiene_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' SubItems follow the column order of CargaMantenimientos: 0 codigo, 2 equipment code,
+        ' 3 equipment, 4 component code, 5 component, 7 frequency.
+        varRevision = listaMantiene.FocusedItem.SubItems(0).Text
+        varEquipo = listaMantiene.FocusedItem.SubItems(2).Text
+        varComponente = listaMantiene.FocusedItem.SubItems(4).Text
+        varFrecuencia = listaMantiene.FocusedItem.SubItems(7).Text
+        InicializaDatos()
+        Dim cnConexion As New SqlCeConnection(System.Configuration.ConfigurationManager.ConnectionStrings("cnconexion").ToString)
+        cnConexion.Open()
+        Dim varDataReader As SqlCeDataReader
+        strSQL = "SELECT fecha, siguiente, incidencia, origen, consecuencia, observaciones FROM mantenimientos WHERE codigo = @codigo"
+        Dim cmComando As New SqlCeCommand(strSQL, cnConexion)
+        cmComando.Parameters.AddWithValue("@codigo", varRevision)
+        varDataReader = cmComando.ExecuteReader
+        While varDataReader.Read
+            txtFecha.Text = varDataReader("fecha")
+            txtSiguiente.Text = varDataReader("siguiente")
+            txtEquipo.Text = listaMantiene.FocusedItem.SubItems(3).Text
+            txtCompo.Text = listaMantiene.FocusedItem.SubItems(5).Text
+            txtIncidencia.Text = varDataReader("incidencia")
+            txtOrigen.Text = varDataReader("origen")
+            txtConsecuencia.Text = varDataReader("consecuencia")
+            txtObserva.Text = varDataReader("observaciones")
+        End While
+        varDataReader.Close()
+        cnConexion.Close()
+        cnConexion.Dispose()
+        cmComando.Dispose()
+    End Sub
+
+    Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The same required fields as in RealizadosPreventivos, both dates parsing.
+        If txtFecha.Text <> "" And txtEquipo.Text <> "" And txtCompo.Text <> "" And txtSiguiente.Text <> "" And IsDate(txtFecha.Text) And IsDate(txtSiguiente.Text) Then
+            If lblEstado.Text = "modificando" Then
+                ' varRevision holds the code of the history row loaded before "Modificar".
+                strSQL = "UPDATE mantenimientos SET fecha = @fecha, codigoequipo = @equipo, codigocomponente = @componente, incidencia = @incidencia, origen = @origen, consecuencia = @consecuencia, observaciones = @observaciones, siguiente = @siguiente WHERE codigo = @codigo"
+            Else
+                varRevision = CInt(DevuelveValor("SELECT MAX(codigo) AS codigo FROM mantenimientos")) + 1
+                strSQL = "INSERT INTO mantenimientos (codigo, fecha, codigoequipo, codigocomponente, incidencia, origen, consecuencia, observaciones, siguiente, tipo) VALUES (@codigo, @fecha, @equipo, @componente, @incidencia, @origen, @consecuencia, @observaciones, @siguiente, @tipo)"
+            End If
+            ejecutaSQL(strSQL, "@codigo", varRevision, "@fecha", CDate(txtFecha.Text), "@equipo", varEquipo, "@componente", varComponente, _
+                       "@incidencia", txtIncidencia.Text, "@origen", txtOrigen.Text, "@consecuencia", txtConsecuencia.Text, _
+                       "@observaciones", txtObserva.Text, "@siguiente", CDate(txtSiguiente.Text), "@tipo", varTipoManto)
+
+            If lblEstado.Text = "añadiendo" Then
+                ' As in RealizadosPreventivos, the component's pending revision is replaced by one
+                ' at the next date.
+                RegistrosAfectados = ejecutaSQL("DELETE FROM revisiones WHERE codigocomponente = @componente", "@componente", varComponente)
+                varRevision = CInt(DevuelveValor("SELECT MAX(codigo) AS codigo FROM revisiones")) + 1
+                ejecutaSQL("INSERT INTO revisiones (codigo, codigoequipo, codigocomponente, proximarevision) VALUES (@codigo, @equipo, @componente, @siguiente)", _
+                           "@codigo", varRevision, "@equipo", varEquipo, "@componente", varComponente, "@siguiente", CDate(txtSiguiente.Text))
+            End If
+
+            MenuPrincipal.CargaRevisiones()
+            Me.Close()
+        Else
+            MsgBox("Para poder guardar los datos es obligatorio introducir:" & vbCrLf & "Fecha" & vbCrLf & "Equipo" & vbCrLf & "Actuación" & vbCrLf & "Siguiente revisión", MsgBoxStyle.OkOnly, "! ! A T E N C I Ó N  ! !")
+        End If
+    End Sub
+
     Sub InicializaDatos()
         txtFecha.Text = ""
         txtEquipo.Text = ""

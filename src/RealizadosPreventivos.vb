@@ -226,9 +226,8 @@ Public Class RealizadosPreventivos
     End Sub
     Private Sub txtFecha_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFecha.KeyPress
         If e.KeyChar = Microsoft.VisualBasic.ChrW(13) Then
-            ' On Enter the next date is recalculated from the frequency of the focused history
-            ' row, not from varFrecuencia.
-            txtSiguiente.Text = CDate(txtFecha.Text).AddDays(CDbl(listaMantiene.FocusedItem.SubItems(7).Text))
+            ' On Enter the next date is recalculated from the loaded component's frequency.
+            txtSiguiente.Text = CDate(txtFecha.Text).AddDays(varFrecuencia)
         End If
     End Sub
     Private Sub btnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminar.Click

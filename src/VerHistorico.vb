@@ -87,6 +87,20 @@ Public Class VerHistorico
 
     End Sub
 
+    Private Sub listaMantiene_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Sub-items in the order VerHistorico_Load adds them: codigo, fecha, equipo, actuacion,
+        ' incidencia, origen, consecuencia, observaciones, tipo.
+        txtFecha.Text = listaMantiene.FocusedItem.SubItems(1).Text
+        txtEquipo.Text = listaMantiene.FocusedItem.SubItems(2).Text
+        txtCompo.Text = listaMantiene.FocusedItem.SubItems(3).Text
+        txtIncidencia.Text = listaMantiene.FocusedItem.SubItems(4).Text
+        txtOrigen.Text = listaMantiene.FocusedItem.SubItems(5).Text
+        txtConsecuencia.Text = listaMantiene.FocusedItem.SubItems(6).Text
+        txtObserva.Text = listaMantiene.FocusedItem.SubItems(7).Text
+        ' The corrective fields are shown only for an entry of type "co", the one that carries them.
+        grpPreviene.Visible = (listaMantiene.FocusedItem.SubItems(8).Text = "co")
+    End Sub
+
     Private Sub listaMantiene_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listaMantiene.SelectedIndexChanged
 
     End Sub

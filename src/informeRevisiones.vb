@@ -4,14 +4,24 @@ Imports System.Configuration
 Public Class informeRevisiones
 
     Private Sub btnImprime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprime.Click
-
+        PrintForm()
     End Sub
 
     Private Sub PrintForm()
         btnImprime.Visible = False
+        ' An image of the form, without the button, fitted to the page width of the default printer.
+        Me.Refresh()
+        Dim imagen As New Bitmap(Me.ClientSize.Width, Me.ClientSize.Height)
+        Dim pantalla As Graphics = Graphics.FromImage(imagen)
+        pantalla.CopyFromScreen(Me.PointToScreen(Point.Empty), Point.Empty, Me.ClientSize)
+        pantalla.Dispose()
+        Dim documento As New System.Drawing.Printing.PrintDocument
+        AddHandler documento.PrintPage, Sub(s As Object, ev As System.Drawing.Printing.PrintPageEventArgs) _
+            ev.Graphics.DrawImage(imagen, ev.MarginBounds.Left, ev.MarginBounds.Top, ev.MarginBounds.Width, CInt(imagen.Height * ev.MarginBounds.Width / imagen.Width))
+        documento.Print()
+        documento.Dispose()
+        imagen.Dispose()
         btnImprime.Visible = True
-
-
     End Sub
 
     Private Sub informeRevisiones_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
