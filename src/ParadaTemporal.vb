@@ -20,9 +20,10 @@ Public Class ParadaTemporal
             strSQL = "insert into paradastemporales (fechahasta) values ( " & Convier(txtFecha.Text, 3) & ")"
             Call ejecutaSQL(strSQL)
 
-            ' fecharealizada is assigned first so it keeps the old proximarevision, and
-            ' enparada='si' marks the row. Cancelling relies on both to restore the date.
-            strSQL = "update revisiones set fecharealizada=proximarevision, proximarevision =" & Convier(txtFecha.Text, 3) & " , " & _
+            ' fecharealizada is assigned first so it keeps the old proximarevision, unless the row is
+            ' already in shutdown and holds it, and enparada='si' marks the row. Cancelling relies on
+            ' both to restore the date.
+            strSQL = "update revisiones set fecharealizada=case when enparada='si' then fecharealizada else proximarevision end, proximarevision =" & Convier(txtFecha.Text, 3) & " , " & _
                      "enparada='si' " & _
                      "where proximarevision < " & Convier(txtFecha.Text, 3)
             Call ejecutaSQL(strSQL)

@@ -64,18 +64,19 @@ Public Class Realizados
         varDataReader = cmComando.ExecuteReader
 
         ' The column order of RealizadosPreventivos: codigo, fecha, codequipo, equipo, codcompo,
-        ' componente, actuacion, siguiente (the frequency).
+        ' componente, actuacion, siguiente (the frequency). Without its equipment or component row
+        ' an entry shows those cells empty.
         listaMantiene.Items.Clear()
         listaMantiene.BeginUpdate()
         While varDataReader.Read
             elementoLista = listaMantiene.Items.Add(varDataReader("codigo"))
             elementoLista.SubItems.Add(varDataReader("fecha"))
             elementoLista.SubItems.Add(varDataReader("codigoequipo"))
-            elementoLista.SubItems.Add(varDataReader("denominacion"))
+            elementoLista.SubItems.Add(varDataReader("denominacion") & "")
             elementoLista.SubItems.Add(varDataReader("codigocomponente"))
-            elementoLista.SubItems.Add(varDataReader("actuacion"))
+            elementoLista.SubItems.Add(varDataReader("actuacion") & "")
             elementoLista.SubItems.Add(varDataReader("actuacionrealizada"))
-            elementoLista.SubItems.Add(varDataReader("frecuencia"))
+            elementoLista.SubItems.Add(varDataReader("frecuencia") & "")
         End While
         varDataReader.Close()
         listaMantiene.EndUpdate()
@@ -90,7 +91,7 @@ Public Class Realizados
         varRevision = listaMantiene.FocusedItem.SubItems(0).Text
         varEquipo = listaMantiene.FocusedItem.SubItems(2).Text
         varComponente = listaMantiene.FocusedItem.SubItems(4).Text
-        varFrecuencia = listaMantiene.FocusedItem.SubItems(7).Text
+        varFrecuencia = Val(listaMantiene.FocusedItem.SubItems(7).Text)
         InicializaDatos()
         Dim cnConexion As New SqlCeConnection(System.Configuration.ConfigurationManager.ConnectionStrings("cnconexion").ToString)
         cnConexion.Open()
@@ -104,10 +105,10 @@ Public Class Realizados
             txtSiguiente.Text = varDataReader("siguiente")
             txtEquipo.Text = listaMantiene.FocusedItem.SubItems(3).Text
             txtCompo.Text = listaMantiene.FocusedItem.SubItems(5).Text
-            txtIncidencia.Text = varDataReader("incidencia")
-            txtOrigen.Text = varDataReader("origen")
-            txtConsecuencia.Text = varDataReader("consecuencia")
-            txtObserva.Text = varDataReader("observaciones")
+            txtIncidencia.Text = varDataReader("incidencia") & ""
+            txtOrigen.Text = varDataReader("origen") & ""
+            txtConsecuencia.Text = varDataReader("consecuencia") & ""
+            txtObserva.Text = varDataReader("observaciones") & ""
         End While
         varDataReader.Close()
         cnConexion.Close()
@@ -236,13 +237,13 @@ Public Class Realizados
             ' al seleccionar el componente, buscamos su frecuencia de mantenimiento
             strSQL = "SELECT frecuencia  FROM componentes where codigocomponente=" & varComponente
             varFrecuencia = DevuelveValor(strSQL)
-            ' CDate throws if txtFecha does not hold a valid date.
-            txtSiguiente.Text = CDate(txtFecha.Text).AddDays(varFrecuencia)
+            ' Without a valid date in txtFecha the next revision is left for Enter or F to set.
+            If IsDate(txtFecha.Text) Then txtSiguiente.Text = CDate(txtFecha.Text).AddDays(varFrecuencia)
         End If
     End Sub
 
     Private Sub txtFecha_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFecha.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(13) AndAlso IsDate(txtFecha.Text) Then
             ' Enter recalculates the next revision from the typed date with the current frequency.
             txtSiguiente.Text = CDate(txtFecha.Text).AddDays(varFrecuencia)
         End If
@@ -255,7 +256,7 @@ Public Class Realizados
         ' designer.
         varBorrar = "¿QUIERES BORRAR EL SIGUIENTE MANTENIMIENTO?:" & vbCrLf & vbCrLf & listaMantiene.FocusedItem.SubItems(3).Text & " / " & listaMantiene.FocusedItem.SubItems(5).Text & vbCrLf & vbCrLf & "¿ESTAS COMPLETAMENTE SEGURO?"
         If MsgBox(varBorrar, MsgBoxStyle.YesNo, "!! A T E C I Ó N !!") = MsgBoxResult.Yes Then
-            strSQL = "delete from mantenimientos where codigo =" & varRevision
+            strSQL = "delete from mantenimientos where codigo =" & listaMantiene.FocusedItem.SubItems(0).Text
             ejecutaSQL(strSQL)
             CargaMantenimientos()
         End If

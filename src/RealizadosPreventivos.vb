@@ -57,7 +57,7 @@ Public Class RealizadosPreventivos
         Dim CMD As New System.Data.SqlServerCe.SqlCeCommand(strSQL, CN)
         dr = CMD.ExecuteReader
         ' Rows are cleared before each load, so reloading after a delete does not duplicate
-        ' entries.
+        ' entries. Without its equipment or component row an entry shows those cells empty.
         listaMantiene.Items.Clear()
         listaMantiene.BeginUpdate()
         If dr.IsClosed = False Then
@@ -65,11 +65,11 @@ Public Class RealizadosPreventivos
                 elementoLista = listaMantiene.Items.Add(dr("codigo"))
                 elementoLista.SubItems.Add(dr("fecha"))
                 elementoLista.SubItems.Add(dr("codigoequipo"))
-                elementoLista.SubItems.Add(dr("denominacion"))
+                elementoLista.SubItems.Add(dr("denominacion") & "")
                 elementoLista.SubItems.Add(dr("codigocomponente"))
-                elementoLista.SubItems.Add(dr("actuacion"))
+                elementoLista.SubItems.Add(dr("actuacion") & "")
                 elementoLista.SubItems.Add(dr("actuacionrealizada"))
-                elementoLista.SubItems.Add(dr("frecuencia"))
+                elementoLista.SubItems.Add(dr("frecuencia") & "")
             Loop
         End If
         dr.Close()
@@ -140,6 +140,15 @@ Public Class RealizadosPreventivos
         On Error Resume Next
         ' All four fields are required, and both dates must parse, before anything is written.
         If txtFecha.Text <> "" And txtEquipo.Text <> "" And txtCompo.Text <> "" And txtSiguiente.Text <> "" And IsDate(txtFecha.Text) And IsDate(txtSiguiente.Text) Then
+            If lblEstado.Text = "modificando" Then
+                ' varRevision holds the code of the history row loaded before "Modificar"; only that
+                ' row changes, and the pending review stays as it is.
+                ejecutaSQL("UPDATE mantenimientos SET fecha = @fecha, codigoequipo = @equipo, codigocomponente = @componente, observaciones = @observaciones, siguiente = @siguiente WHERE codigo = @codigo", _
+                           "@codigo", varRevision, "@fecha", CDate(txtFecha.Text), "@equipo", varEquipo, "@componente", varComponente, _
+                           "@observaciones", txtObserva.Text, "@siguiente", CDate(txtSiguiente.Text))
+                If Err.Number = 0 Then Me.Close() Else MsgBox(Err.Description, MsgBoxStyle.OkOnly, "! ! A T E N C I Ó N  ! !")
+                Exit Sub
+            End If
             ' crear el mantenimiento
             strSQL = "SELECT MAX(codigo) AS codigo FROM mantenimientos"
             ' The new code is the current maximum plus one, e.g. a maximum of 41 gives 42.
@@ -149,6 +158,9 @@ Public Class RealizadosPreventivos
             ' Apostrophes in the observations are doubled so the text literal stays closed.
             strSQL = "INSERT INTO mantenimientos (codigo,fecha,codigoequipo,codigocomponente,observaciones,siguiente,tipo) VALUES (" & varRevision & "," & Convier(txtFecha.Text, 3) & "," & varEquipo & "," & varComponente & ",'" & Replace(txtObserva.Text, "'", "''") & "'," & Convier(txtSiguiente.Text, 3) & ",'" & varTipoManto & "') "
             ejecutaSQL(strSQL)
+            ' A failed step so far stops here, before the pending review is touched, and the form
+            ' stays open with what was typed.
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OkOnly, "! ! A T E N C I Ó N  ! !") : Exit Sub
 
             'buscar la revisión a borrar
             strSQL = "delete from revisiones where codigocomponente =" & varComponente
@@ -219,22 +231,23 @@ Public Class RealizadosPreventivos
             txtCompo.Text = varValorBuscado
             strSQL = "SELECT frecuencia  FROM componentes where codigocomponente=" & varComponente
             varFrecuencia = DevuelveValor(strSQL)
-            ' This recalculates from the date already in txtFecha, so that field must hold a valid
+            ' This recalculates from the date already in txtFecha, when that field holds a valid
             ' date.
-            txtSiguiente.Text = CDate(txtFecha.Text).AddDays(varFrecuencia)
+            If IsDate(txtFecha.Text) Then txtSiguiente.Text = CDate(txtFecha.Text).AddDays(varFrecuencia)
         End If
     End Sub
     Private Sub txtFecha_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFecha.KeyPress
-        If e.KeyChar = Microsoft.VisualBasic.ChrW(13) Then
+        If e.KeyChar = Microsoft.VisualBasic.ChrW(13) AndAlso IsDate(txtFecha.Text) Then
             ' On Enter the next date is recalculated from the loaded component's frequency.
             txtSiguiente.Text = CDate(txtFecha.Text).AddDays(varFrecuencia)
         End If
     End Sub
     Private Sub btnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminar.Click
+        If listaMantiene.FocusedItem Is Nothing Then Exit Sub
         Select Case MsgBox("¿QUIERES BORRAR EL SIGUIENTE MANTENIMIENTO?:" & vbCrLf & vbCrLf & listaMantiene.FocusedItem.SubItems(3).Text & " / " & listaMantiene.FocusedItem.SubItems(5).Text & vbCrLf & vbCrLf & "¿ESTAS COMPLETAMENTE SEGURO?", MsgBoxStyle.YesNo, "!! A T E C I Ó N !!")
             Case MsgBoxResult.Yes
-                ' varRevision is the code of the history row clicked last.
-                strSQL = "delete from mantenimientos where codigo =" & varRevision
+                ' The code of the focused history row, the one named in the question.
+                strSQL = "delete from mantenimientos where codigo =" & listaMantiene.FocusedItem.SubItems(0).Text
                 ejecutaSQL(strSQL)
                 CargaMantenimientos()
             Case MsgBoxResult.No

@@ -57,24 +57,25 @@ Public Class VerHistorico
             While datosHistorico.Read
                 ' Sub-items must follow the designer column order: codigo, fecha, equipo,
                 ' actuacion, incidencia, origen, consecuencia, observaciones, tipo. The codigo
-                ' column is 1 pixel wide, so the key travels with the row but is not seen.
+                ' column is 1 pixel wide, so the key travels with the row but is not seen. A null
+                ' value (no equipment or component row, no text) is shown as an empty cell.
                 elementoLista = listaMantiene.Items.Add(datosHistorico("codigo"))
                 elementoLista.SubItems.Add(datosHistorico("fecha"))
-                elementoLista.SubItems.Add(datosHistorico("denominacion"))
-                elementoLista.SubItems.Add(datosHistorico("actuacion"))
+                elementoLista.SubItems.Add(datosHistorico("denominacion") & "")
+                elementoLista.SubItems.Add(datosHistorico("actuacion") & "")
                 ' Only entries of type "co" carry incidence, origin and consequence. Other types
                 ' get three empty cells so observaciones and tipo stay under their own headers.
-                If datosHistorico("tipo") = "co" Then
-                    elementoLista.SubItems.Add(datosHistorico("incidencia"))
-                    elementoLista.SubItems.Add(datosHistorico("origen"))
-                    elementoLista.SubItems.Add(datosHistorico("consecuencia"))
+                If datosHistorico("tipo") & "" = "co" Then
+                    elementoLista.SubItems.Add(datosHistorico("incidencia") & "")
+                    elementoLista.SubItems.Add(datosHistorico("origen") & "")
+                    elementoLista.SubItems.Add(datosHistorico("consecuencia") & "")
                 Else
                     elementoLista.SubItems.Add("")
                     elementoLista.SubItems.Add("")
                     elementoLista.SubItems.Add("")
                 End If
-                elementoLista.SubItems.Add(datosHistorico("observaciones"))
-                elementoLista.SubItems.Add(datosHistorico("tipo"))
+                elementoLista.SubItems.Add(datosHistorico("observaciones") & "")
+                elementoLista.SubItems.Add(datosHistorico("tipo") & "")
             End While
         End If
         ' The reader is closed before the connection it uses.

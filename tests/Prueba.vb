@@ -63,6 +63,14 @@ Public MustInherit Class Prueba
         reloj.Start()
     End Sub
 
+    ''' <summary>Picks the first row of the next MuestraDatos dialog.</summary>
+    Protected Shared Sub EligeElPrimero()
+        AlAbrirDialogo(Sub(dialogo)
+                           DirectCast(dialogo, MuestraDatos).lista.Items(0).Focused = True
+                           DirectCast(dialogo, MuestraDatos).btnSelecciona.PerformClick()
+                       End Sub)
+    End Sub
+
     ''' <summary>Raises a control's event as a user's click or key would, e.g. "OnClick".</summary>
     Protected Shared Sub Dispara(ByVal control As Control, ByVal metodo As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {e})

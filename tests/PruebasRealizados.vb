@@ -25,6 +25,20 @@ Public Class PruebasRealizadosPreventivos
         Assert.Equal(#6/30/2027#, CDate(Formularios.RealizadosPreventivos.txtSiguiente.Text))
     End Sub
 
+    <Fact>
+    Public Sub SinFechaValidaElegirComponenteOEnterNoCalculanLaSiguiente()
+        varRevision = 0
+        varEquipo = 1
+        Dim preventivo = Formularios.RealizadosPreventivos
+        preventivo.Show()
+        EligeElPrimero()
+        preventivo.btnBuscaCompo.PerformClick()
+        Assert.Equal("Cambio de aceite", preventivo.txtCompo.Text)
+        preventivo.txtFecha.Text = "31/02/2027"
+        Dispara(preventivo.txtFecha, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Assert.Equal("", preventivo.txtSiguiente.Text)
+    End Sub
+
 End Class
 
 Public Class PruebasRealizados
@@ -78,6 +92,38 @@ Public Class PruebasRealizados
     End Sub
 
     <Fact>
+    Public Sub TrasAnadirSinFechaElegirComponenteOEnterNoCalculanLaSiguiente()
+        Revision(1, 3, #3/1/2027#)
+        varRevision = 1
+        Dim correctivo = Formularios.Realizados
+        correctivo.Show()
+        correctivo.btnCancelar.PerformClick()
+        correctivo.btnAñadir.PerformClick()
+        EligeElPrimero()
+        correctivo.btnBuscaCompo.PerformClick()
+        Assert.Equal("Revisar impulsor", correctivo.txtCompo.Text)
+        correctivo.txtFecha.Text = "31/02/2027"
+        Dispara(correctivo.txtFecha, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Assert.Equal("", correctivo.txtSiguiente.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EliminarBorraLaFilaEnfocadaConElTecladoQueNombraLaPregunta()
+        Revision(1, 3, #3/1/2027#)
+        Mantenimiento(1, 1, "co", "fuga")
+        Mantenimiento(2, 3, "co", "rotura")
+        varRevision = 1
+        Dim correctivo = Formularios.Realizados
+        correctivo.Show()
+        correctivo.btnCancelar.PerformClick()
+        correctivo.btnVerHistorico.PerformClick()
+        correctivo.listaMantiene.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "2").Focused = True
+        AlAbrirDialogo(Sub(pregunta) pregunta.DialogResult = DialogResult.Yes)
+        correctivo.btnEliminar.PerformClick()
+        Assert.Equal({"1"}, Columna(correctivo.listaMantiene, 0))
+    End Sub
+
+    <Fact>
     Public Sub LaFechaElegidaConFPasaAFechaYSiguienteYCerrarSinElegirNoCambiaNada()
         Revision(1, 3, #3/1/2027#)
         varRevision = 1
@@ -127,6 +173,20 @@ Public Class PruebasVerHistorico
         Dispara(historico.listaMantiene, "OnClick", EventArgs.Empty)
         Assert.Equal({"Motor", "Sustituir filtro", "fuga", "origen", "consecuencia", "observado"},
                      {historico.txtEquipo.Text, historico.txtCompo.Text, historico.txtIncidencia.Text, historico.txtOrigen.Text, historico.txtConsecuencia.Text, historico.txtObserva.Text})
+    End Sub
+
+    <Fact>
+    Public Sub UnMantenimientoSinComponenteNiTextosSeListaConLasCeldasVacias()
+        ejecutaSQL("INSERT INTO mantenimientos (codigo, fecha, codigoequipo, codigocomponente, tipo, observaciones, siguiente) VALUES (1, @fecha, 1, 9, NULL, NULL, @fecha)", "@fecha", #1/10/2027#)
+        Formularios.VerHistorico.Show()
+        Assert.Equal({"", "", ""}, {Columna(Formularios.VerHistorico.listaMantiene, 3)(0), Columna(Formularios.VerHistorico.listaMantiene, 7)(0), Columna(Formularios.VerHistorico.listaMantiene, 8)(0)})
+        Dim correctivo = Formularios.Realizados
+        correctivo.Show()
+        correctivo.btnCancelar.PerformClick()
+        correctivo.btnVerHistorico.PerformClick()
+        correctivo.listaMantiene.Items(0).Focused = True
+        Dispara(correctivo.listaMantiene, "OnClick", EventArgs.Empty)
+        Assert.Equal("Motor", correctivo.txtEquipo.Text)
     End Sub
 
 End Class
