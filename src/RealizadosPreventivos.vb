@@ -8,7 +8,7 @@ Public Class RealizadosPreventivos
     Public varFrecuencia As Integer
 
     ' Procedimientos relacionados con la carga del formulario
-    Private Sub Realizados_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RealizadosPreventivos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This value is saved in the tipo column of every mantenimiento created from this form.
         varTipoManto = "pr"
         Me.Top = MenuPrincipal.Top
