@@ -243,7 +243,7 @@ Public Class Realizados
     End Sub
 
     Private Sub txtFecha_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFecha.KeyPress
-        If e.KeyChar = Chr(13) AndAlso IsDate(txtFecha.Text) Then
+        If e.KeyChar = ControlChars.Cr AndAlso IsDate(txtFecha.Text) Then
             ' Enter recalculates the next revision from the typed date with the current frequency.
             txtSiguiente.Text = CDate(txtFecha.Text).AddDays(varFrecuencia)
         End If

@@ -237,7 +237,7 @@ Public Class RealizadosPreventivos
         End If
     End Sub
     Private Sub txtFecha_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFecha.KeyPress
-        If e.KeyChar = Microsoft.VisualBasic.ChrW(13) AndAlso IsDate(txtFecha.Text) Then
+        If e.KeyChar = ControlChars.Cr AndAlso IsDate(txtFecha.Text) Then
             ' On Enter the next date is recalculated from the loaded component's frequency.
             txtSiguiente.Text = CDate(txtFecha.Text).AddDays(varFrecuencia)
         End If
