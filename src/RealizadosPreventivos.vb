@@ -166,7 +166,7 @@ Public Class RealizadosPreventivos
             strSQL = "delete from revisiones where codigocomponente =" & varComponente
             ' This removes every pending review for the component, not only the one loaded in
             ' CargaConcreto, so at most the one inserted below remains.
-            RegistrosAfectados = (ejecutaSQL(strSQL))
+            RegistrosAfectados = ejecutaSQL(strSQL)
 
             ' crear la revisión
             strSQL = "SELECT MAX(codigo) AS codigo FROM revisiones"
